@@ -46,7 +46,7 @@ Public MustInherit Class WedgeTest
         AddHandler timer.Tick, Sub()
                                    If queue.Count > 0 Then
                                        form.BeginInvoke(queue.Dequeue())
-                                   ElseIf Application.OpenForms.Count > 1 Then
+                                   ElseIf Application.OpenForms.Count > 1 AndAlso Not form.IsDisposed Then
                                        form.BeginInvoke(Sub() Application.OpenForms(Application.OpenForms.Count - 1).Close())
                                    Else
                                        timer.Stop()
@@ -68,6 +68,11 @@ Public MustInherit Class WedgeTest
         For Each device In readers
             device.Dispose()
         Next
+        ' The hidden dialog and the closed message boxes are disposed now, while Windows Forms still runs,
+        ' not by the finalizer when the test domain unloads.
+        CALRALIX.My.MyProject.Forms.CounterDlg = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Class
 
