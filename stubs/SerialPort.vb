@@ -57,13 +57,14 @@ Namespace Global.System.IO.Ports
             Try
                 While input Is stream
                     Dim count As Integer = stream.Read(buffer, 0, buffer.Length)
+                    If count = 0 Then Continue While
                     Dim waiting As Integer
                     SyncLock received
                         received.Append(Text.Encoding.ASCII.GetString(buffer, 0, count))
                         waiting = received.Length
                     End SyncLock
                     ' SerialDataReceivedEventArgs can't be made outside System.dll; ArwApp doesn't read it.
-                    If count > 0 AndAlso waiting >= ReceivedBytesThreshold AndAlso input Is stream Then RaiseEvent DataReceived(Me, Nothing)
+                    If waiting >= ReceivedBytesThreshold AndAlso input Is stream Then RaiseEvent DataReceived(Me, Nothing)
                 End While
             Catch ex As IOException
                 ' The device went away; the port reads nothing more.
