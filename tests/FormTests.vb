@@ -95,8 +95,8 @@ Public Class FormTests
 
     <Fact>
     Public Sub ClosingSavesPortBaudAndHandshakeForTheNextStart()
-        StartReader("COM8")
-        StartReader("COM9")
+        ReaderOn("COM8")
+        ReaderOn("COM9")
         Dim wedge = OpenWedge()
         wedge.port.SelectedItem = "COM9"
         wedge.baud.SelectedItem = "19200"

@@ -8,7 +8,7 @@ Public Class ReaderTests
         Assert.Equal("Not Available", wedge.portStatus.Text)
         Assert.False(wedge.StartReader.Enabled)
 
-        StartReader("COM9")
+        ReaderOn("COM9")
         wedge.port.DroppedDown = True
         Assert.Contains("COM9", wedge.port.Items.Cast(Of String)())
         wedge.port.SelectedItem = "COM9"
@@ -21,7 +21,7 @@ Public Class ReaderTests
 
     <Fact>
     Public Sub StartOpensThePortAndAGonePortIsNotAvailable()
-        Dim device = StartReader("COM9")
+        Dim device = ReaderOn("COM9")
         Dim wedge = OpenWedge()
 
         Click(wedge.StartReader)
@@ -38,7 +38,7 @@ Public Class ReaderTests
 
     <Fact>
     Public Sub StopClosesThePortAndEnablesTheSetup()
-        Dim device = StartReader("COM9")
+        Dim device = ReaderOn("COM9")
         Dim wedge = OpenWedge()
         Click(wedge.StartReader)
 
@@ -54,7 +54,7 @@ Public Class ReaderTests
 
     <Fact>
     Public Sub TagLinesShowWithLeadAndTrailAndOtherLinesAreOnlyLogged()
-        Dim device = StartReader("COM9")
+        Dim device = ReaderOn("COM9")
         Dim wedge = OpenWedge()
         wedge.LeadStr.Text = "<"
         wedge.TrailStr.Text = ">"
@@ -71,7 +71,7 @@ Public Class ReaderTests
 
     <Fact>
     Public Sub BlankNulAndAvidLinesAreNotTags()
-        Dim device = StartReader("COM9")
+        Dim device = ReaderOn("COM9")
         Dim wedge = OpenWedge()
         wedge.TrailStr.Text = "{#}"
         Click(wedge.StartReader)
@@ -87,7 +87,7 @@ Public Class ReaderTests
 
     <Fact>
     Public Sub LogIsTrimmedPast32000Characters()
-        Dim device = StartReader("COM9")
+        Dim device = ReaderOn("COM9")
         Dim wedge = OpenWedge()
         Click(wedge.StartReader)
         wedge.viewraw.Text = String.Concat(Enumerable.Repeat(New String("x"c, 98) & vbCrLf, 330))
@@ -101,7 +101,7 @@ Public Class ReaderTests
 
     <Fact>
     Public Sub EachTypedTextAdvancesTheCounterOnce()
-        Dim device = StartReader("COM9")
+        Dim device = ReaderOn("COM9")
         Dim wedge = OpenWedge()
         wedge.Counter = 5
         wedge.LeadStr.Text = "{##}"

@@ -28,7 +28,7 @@ Public MustInherit Class WedgeTest
     End Sub
 
     ''' <summary>Lets the forms handle their messages until the condition holds or five seconds pass.</summary>
-    Protected Shared Sub WaitFor(condition As Func(Of Boolean))
+    Friend Shared Sub WaitFor(condition As Func(Of Boolean))
         Dim giveUp = DateTime.Now.AddSeconds(5)
         While Not condition() AndAlso DateTime.Now < giveUp
             Application.DoEvents()
@@ -55,7 +55,7 @@ Public MustInherit Class WedgeTest
         timer.Start()
     End Sub
 
-    Protected Function StartReader(port As String) As Reader
+    Protected Function ReaderOn(port As String) As Reader
         Dim device As New Reader(port)
         readers.Add(device)
         Return device
@@ -88,10 +88,7 @@ Public Class Reader
         link = "/dev/" & port
         Dim other = IO.Path.Combine(IO.Path.GetTempPath(), port & ".reader")
         socat = Shell("socat pty,raw,echo=0,link=" & link & " pty,raw,echo=0,link=" & other)
-        Dim giveUp = DateTime.Now.AddSeconds(5)
-        While Not (IO.File.Exists(link) And IO.File.Exists(other)) AndAlso DateTime.Now < giveUp
-            Threading.Thread.Sleep(20)
-        End While
+        WedgeTest.WaitFor(Function() IO.File.Exists(link) And IO.File.Exists(other))
         lines = New IO.FileStream(other, IO.FileMode.Open, IO.FileAccess.Write)
     End Sub
 
