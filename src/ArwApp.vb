@@ -60,7 +60,7 @@ Partial Friend Class ArwApp
 
         CRLF = vbCrLf
 
-        While SerialPort1.BytesToRead>0
+        While SerialPort1.IsOpen AndAlso SerialPort1.BytesToRead>0
             rdrInObj = SerialPort1.ReadExisting()
             Dim i_char As Long
             i_char = 0
@@ -132,9 +132,9 @@ Partial Friend Class ArwApp
 
     Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         ' DataReceived is raised on a thread-pool thread, but ProcessSerial updates controls and
-        ' calls SendKeys, so it is marshalled to the form's thread. Invoke waits until each batch
-        ' has been handled.
-        Me.Invoke(New EventHandler(AddressOf ProcessSerial))
+        ' calls SendKeys, so it is marshalled to the form's thread. BeginInvoke doesn't wait, because
+        ' Close, run on the form's thread, waits for this thread to end.
+        Me.BeginInvoke(New EventHandler(AddressOf ProcessSerial))
     End Sub
 
     Private Sub CounterBtn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CounterBtn.Click

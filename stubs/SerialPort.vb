@@ -8,6 +8,7 @@ Namespace Global.System.IO.Ports
 
         Private _portName As String = "COM1"
         Private input As FileStream
+        Private reader As Threading.Thread
         Private ReadOnly received As New Text.StringBuilder()
 
         Public Property BaudRate As Integer = 9600
@@ -47,7 +48,7 @@ Namespace Global.System.IO.Ports
             Shell("stty -F " & device & " " & BaudRate & " raw -echo min 0 time 1", AppWinStyle.Hide, True)
             Dim stream As New FileStream(device, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
             input = stream
-            Dim reader As New Threading.Thread(Sub() ReadLoop(stream))
+            reader = New Threading.Thread(Sub() ReadLoop(stream))
             reader.IsBackground = True
             reader.Start()
         End Sub
@@ -75,7 +76,15 @@ Namespace Global.System.IO.Ports
 
         Public Sub Close()
             input = Nothing
+            ' Like the real port, Close returns once the thread that raises DataReceived has ended.
+            If reader IsNot Nothing Then reader.Join()
         End Sub
+
+        Public ReadOnly Property IsOpen As Boolean
+            Get
+                Return input IsNot Nothing
+            End Get
+        End Property
 
         Public Sub DiscardInBuffer()
             SyncLock received

@@ -41,9 +41,11 @@ Public Class ReaderTests
         Dim device = ReaderOn("COM9")
         Dim wedge = OpenWedge()
         Click(wedge.StartReader)
+        device.Send("123456789012345" & vbCrLf)
+        Threading.Thread.Sleep(500) ' the line arrives while the form is busy
 
         Click(wedge.StopReader)
-        device.Send("123456789012345" & vbCrLf)
+        device.Send("987654321012345" & vbCrLf)
         WaitFor(Function() wedge.viewraw.Text <> "")
 
         Assert.Equal("", wedge.viewraw.Text)
