@@ -520,7 +520,7 @@ Partial Friend Class ArwApp
         End Select
     End Function
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles AvidLogoButton.Click
+    Private Sub AvidLogoButton_Click(sender As Object, e As EventArgs) Handles AvidLogoButton.Click
         Dim webAddress As String = "http://www.northbeam.example/"
         Process.Start(webAddress)
     End Sub
