@@ -432,9 +432,9 @@ Partial Friend Class ArwApp
                 If InStr(9, sTag, "-", CompareMethod.Binary) = 9 Then
                     For i = 10 To 16
                         num = Asc(Mid(sTag, i, 1))
-                        ' 48 is Asc("0") and &H39 is Asc("9"), so this accepts only decimal
+                        ' &H30 is Asc("0") and &H39 is Asc("9"), so this accepts only decimal
                         ' digits.
-                        If num <MB_ICONEXCLAMATION Or num >&H39 Then
+                        If num <&H30 Or num >&H39 Then
                             GetTagType = TagType.Unknown
                             Exit Function
                         End If
@@ -450,7 +450,7 @@ Partial Friend Class ArwApp
                     For i = TagLen To 6 Step - 1
                         If i<>13 And i<>9 Then
                             num = Asc(Mid(sTag, i, 1))
-                            If num <MB_ICONEXCLAMATION Or num >&H39 Then
+                            If num <&H30 Or num >&H39 Then
                                 GetTagType = TagType.Unknown
                                 Exit Function
                             End If
@@ -460,7 +460,7 @@ Partial Friend Class ArwApp
                 Else
                     For i = TagLen To 1 Step - 1
                         num = Asc(Mid(sTag, i, 1))
-                        If (num <MB_ICONEXCLAMATION Or num >&H39) And num <> (&H2E) And num <> (&H2A) Then
+                        If (num <&H30 Or num >&H39) And num <> (&H2E) And num <> (&H2A) Then
                             GetTagType = TagType.Unknown
                             Exit Function
                         End If
@@ -477,7 +477,7 @@ Partial Friend Class ArwApp
             Case 15
                 For i = TagLen To 1 Step - 1
                     num = Asc(Mid(sTag, i, 1))
-                    If num <MB_ICONEXCLAMATION Or num >&H39 Then
+                    If num <&H30 Or num >&H39 Then
                         GetTagType = TagType.Unknown
                         Exit Function
                     End If
@@ -488,7 +488,7 @@ Partial Friend Class ArwApp
                     num = Asc(Mid(sTag, i, 1))
                     ' For 14 characters, digits, uppercase A to F, "." and "*" are allowed.
                     ' Lowercase hex gives Unknown.
-                    If (num <MB_ICONEXCLAMATION Or num >&H39) And (num <&H41 Or num >&H46) And num <>&H2E And num <>&H2A Then
+                    If (num <&H30 Or num >&H39) And (num <&H41 Or num >&H46) And num <>&H2E And num <>&H2A Then
                         GetTagType = TagType.Unknown
                         Exit Function
                     End If
@@ -497,7 +497,7 @@ Partial Friend Class ArwApp
             Case 10
                 For i = TagLen To 1 Step - 1
                     num = Asc(Mid(sTag, i, 1))
-                    If num >= MB_ICONEXCLAMATION And num <= &H39 Then
+                    If num >= &H30 And num <= &H39 Then
                         'do nothing
                     ElseIf num >= &H41 And num <= &H46 Then
                         ' Any A to F makes the tag FECAVA, except an "A" in position 10.
