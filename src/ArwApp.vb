@@ -408,7 +408,7 @@ Partial Friend Class ArwApp
         OldIndex = Tabs.SelectedIndex
     End Sub
     Private Function GetTagType(ByRef sTag As String) As TagType
-        Dim InMemory As Boolean
+        Dim HexLetterFound As Boolean
         Dim i As Short
         Dim num As Short
         Dim TagLen As Short
@@ -503,14 +503,14 @@ Partial Friend Class ArwApp
                         ' Any A to F makes the tag FECAVA, except an "A" in position 10.
                         ' "123456789A" gives FECAVAAVID and "12345678B9" gives FECAVA.
                         If i <> 10 Or num <> &H41 Then
-                           InMemory = True
+                           HexLetterFound = True
                         End If
                     Else
                         GetTagType = TagType.Unknown
                         Exit Function
                     End If
                 Next i
-                If InMemory Then
+                If HexLetterFound Then
                     GetTagType = TagType.FECAVA
                 Else
                     GetTagType = TagType.FECAVAAVID
