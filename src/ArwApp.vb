@@ -337,10 +337,10 @@ Partial Friend Class ArwApp
 
         End With
     End Sub
-    Private Function ExpandStr(ByRef str_Renamed As String) As Object
+    Private Function ExpandStr(ByRef str As String) As Object
         Dim Pos As Object
         Dim NowStr As String
-        ExpandStr = str_Renamed
+        ExpandStr = str
 
         NowStr = "{NOW}"
         Pos = InStr(1, ExpandStr, NowStr, CompareMethod.Binary)
