@@ -19,7 +19,7 @@ Partial Class CounterDlg
 	Private components As System.ComponentModel.IContainer
 	Public ToolTip1 As System.Windows.Forms.ToolTip
 	Public WithEvents CounterValue As System.Windows.Forms.TextBox
-	Public WithEvents CancelButton_Renamed As System.Windows.Forms.Button
+	Public WithEvents CancelBtn As System.Windows.Forms.Button
 	Public WithEvents OKButton As System.Windows.Forms.Button
 	'NOTE: The following procedure is required by the Windows Form Designer
 	'It can be modified using the Windows Form Designer.  
@@ -29,7 +29,7 @@ Partial Class CounterDlg
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CounterDlg))
 		Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
 		Me.CounterValue = New System.Windows.Forms.TextBox
-		Me.CancelButton_Renamed = New System.Windows.Forms.Button
+		Me.CancelBtn = New System.Windows.Forms.Button
 		Me.OKButton = New System.Windows.Forms.Button
 		Me.SuspendLayout()
 		Me.CounterValue.AcceptsReturn = True
@@ -45,18 +45,18 @@ Partial Class CounterDlg
 		Me.CounterValue.TabIndex = 2
 		Me.CounterValue.Text = "value"
 		Me.ToolTip1.SetToolTip(Me.CounterValue, "Next counter value")
-		Me.CancelButton_Renamed.BackColor = System.Drawing.SystemColors.Control
-		Me.CancelButton_Renamed.CausesValidation = False
-		Me.CancelButton_Renamed.Cursor = System.Windows.Forms.Cursors.Default
-		Me.CancelButton_Renamed.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.CancelButton_Renamed.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.CancelButton_Renamed.Location = New System.Drawing.Point(120, 40)
-		Me.CancelButton_Renamed.Name = "CancelButton_Renamed"
-		Me.CancelButton_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.CancelButton_Renamed.Size = New System.Drawing.Size(81, 25)
-		Me.CancelButton_Renamed.TabIndex = 1
-		Me.CancelButton_Renamed.Text = "Cancel"
-		Me.CancelButton_Renamed.UseVisualStyleBackColor = False
+		Me.CancelBtn.BackColor = System.Drawing.SystemColors.Control
+		Me.CancelBtn.CausesValidation = False
+		Me.CancelBtn.Cursor = System.Windows.Forms.Cursors.Default
+		Me.CancelBtn.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.CancelBtn.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.CancelBtn.Location = New System.Drawing.Point(120, 40)
+		Me.CancelBtn.Name = "CancelBtn"
+		Me.CancelBtn.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.CancelBtn.Size = New System.Drawing.Size(81, 25)
+		Me.CancelBtn.TabIndex = 1
+		Me.CancelBtn.Text = "Cancel"
+		Me.CancelBtn.UseVisualStyleBackColor = False
 		Me.OKButton.BackColor = System.Drawing.SystemColors.Control
 		Me.OKButton.Cursor = System.Windows.Forms.Cursors.Default
 		Me.OKButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -73,7 +73,7 @@ Partial Class CounterDlg
 		Me.BackColor = System.Drawing.SystemColors.Control
 		Me.ClientSize = New System.Drawing.Size(211, 72)
 		Me.Controls.Add(Me.CounterValue)
-		Me.Controls.Add(Me.CancelButton_Renamed)
+		Me.Controls.Add(Me.CancelBtn)
 		Me.Controls.Add(Me.OKButton)
 		Me.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

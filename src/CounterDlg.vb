@@ -7,7 +7,7 @@ Friend Class CounterDlg
     ''' <summary>
     ''' The Cancel button has CausesValidation off, so invalid text does not block closing.
     ''' </summary>
-    Private Sub CancelButton_Renamed_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles CancelButton_Renamed.Click
+    Private Sub CancelBtn_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles CancelBtn.Click
 
         Me.Hide()
 

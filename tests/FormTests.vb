@@ -84,7 +84,7 @@ Public Class FormTests
         RunSteps(wedge, Sub()
                             dialog.CounterValue.Text = "0"
                             dialog.CounterValue.Focus()
-                            Click(dialog.CancelButton_Renamed)
+                            Click(dialog.CancelBtn)
                         End Sub)
         Click(wedge.CounterBtn)
 
