@@ -51,7 +51,7 @@ Partial Friend Class ArwApp
     End Function
 
     Public Sub ProcessSerial()
-        Dim test_rdrInObj As Char
+        Dim rdrInChar As Char
         Dim CRLF As String
         Dim NewTagFound As Boolean
         Dim FirstCharIs As String
@@ -65,9 +65,9 @@ Partial Friend Class ArwApp
             Dim i_char As Long
             i_char = 0
             While i_char<Len(rdrInObj)
-                test_rdrInObj = rdrInObj(i_char)
+                rdrInChar = rdrInObj(i_char)
                 i_char = i_char + 1
-                Select Case test_rdrInObj
+                Select Case rdrInChar
                     Case Chr(13)
                         'igore carriage return
                     Case Chr(10)
@@ -124,7 +124,7 @@ Partial Friend Class ArwApp
                     Case Else
                         ' RdrLine is a field, so a line split across two DataReceived events is
                         ' joined before its line feed arrives.
-                        RdrLine = RdrLine & test_rdrInObj
+                        RdrLine = RdrLine & rdrInChar
                 End Select
             End While
         End While
