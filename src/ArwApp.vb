@@ -55,7 +55,6 @@ Partial Friend Class ArwApp
         Dim CRLF As String
         Dim NewTagFound As Boolean
         Dim FirstCharIs As String
-        Dim FirstChar As Short
         Dim OldStart As Short
 
         CRLF = vbCrLf
@@ -84,7 +83,6 @@ Partial Friend Class ArwApp
                         End If
 
                         FirstCharIs = Strings.Left(RdrLine,1)
-                        FirstChar = Asc(FirstCharIs)
                         ' Blank lines, NUL-led lines, "Low Battery" messages and lines starting
                         ' "AVID/" are only logged. Any other line counts as a tag and is typed
                         ' out.
