@@ -14,7 +14,6 @@ Friend Class CounterDlg
     End Sub
 
     Private Sub CounterValue_Validating(ByVal eventSender As Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles CounterValue.Validating
-        Dim Cancel As Boolean = eventArgs.Cancel
         Dim value As Short
 
         Try
@@ -26,9 +25,8 @@ Friend Class CounterDlg
         End Try
         If value < 1 Then
             MsgBox("Counter must be 1 or greater.", MsgBoxStyle.Information, "Invalid Counter Value")
-            Cancel = True
+            eventArgs.Cancel = True
         End If
-        eventArgs.Cancel = Cancel
     End Sub
 
     Private Sub OKButton_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles OKButton.Click
