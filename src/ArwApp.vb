@@ -136,7 +136,7 @@ Partial Friend Class ArwApp
     End Sub
 
     Private Sub CounterBtn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CounterBtn.Click
-        CounterDlg.CounterValue.Text = CStr(Counter) + 1
+        CounterDlg.CounterValue.Text = CStr(Counter + 1)
         Compatibility.VB6.ShowForm(CounterDlg, Compatibility.VB6.FormShowConstants.Modal, Me)
     End Sub
 
