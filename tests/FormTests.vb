@@ -1,4 +1,4 @@
-' J1, J7, J8 and J9: the main window, its saved settings and the counter dialog.
+' The main window, its saved settings and the counter dialog.
 Public Class FormTests
     Inherits WedgeTest
 

@@ -1,4 +1,4 @@
-' J10 and J11: Help and the logo hand the user guide and the web address to xdg-open.
+' Help and the logo hand the user guide and the web address to xdg-open.
 Public Class HelpTests
     Inherits WedgeTest
 

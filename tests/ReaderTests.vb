@@ -1,4 +1,4 @@
-' J2 to J6: choosing the COM port, Start and Stop, and reading and typing tags from a reader on it.
+' Choosing the COM port, Start and Stop, and reading and typing tags from a reader on it.
 Public Class ReaderTests
     Inherits WedgeTest
 
